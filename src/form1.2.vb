@@ -41,7 +41,7 @@ Partial Public Class form1
 
     Private sayıcı As Integer '(anlık değer)
     Private sayıcı2 As Integer '(sayıcı 0ğerine getirmek için)
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If ToggleSwitch2.OutputValue = True Then
             MsgBox("HABERLEŞME AÇIKKEN KALİBRASYON YAPAMAZSINIZ!")
         Else
@@ -52,13 +52,13 @@ Partial Public Class form1
             GroupBox14.BringToFront()
         End If
     End Sub
-    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         GroupBox14.Visible = False
         ToggleSwitch2.Visible = True
         ' Cancel reloads the saved file and drops unsaved edits.
         kayıt_getir()
     End Sub
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         kayıt()
     End Sub
     Private Sub kayıt()
@@ -82,14 +82,14 @@ Partial Public Class form1
         GroupBox14.Visible = False
         ToggleSwitch2.Visible = True
     End Sub
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         TextBox1.Text = "0"
         ' The last raw counter value becomes the reference, so the count reads zero from here on.
         ' It is saved at once so it persists.
         sayıcı2 = sayıcı
         kayıt()
     End Sub
-    Private Sub form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         GroupBox14.Visible = False
         ' kayıt_getir shows the panel again if the file cannot be read.
         kayıt_getir()
@@ -196,7 +196,7 @@ hata:
         GroupBox14.Visible = True
         GroupBox14.BringToFront()
     End Sub
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim rec_data As String, temp As Long
         On Error GoTo hata
         If ToggleSwitch2.OutputValue = True Then
