@@ -19,6 +19,14 @@ Namespace VI
             Return New Rectangle(0, top, Width, Height - top)
         End Function
 
+        ' Draws the text at the bottom of the body and gives the height it takes.
+        Protected Function DrawUnder(ByVal g As Graphics, ByVal label As TextDisplay) As Integer
+            If label Is Nothing Then Return 0
+            Dim area As Rectangle = Body()
+            label.Draw(g, New Rectangle(0, area.Bottom - label.Height(), Width, label.Height()))
+            Return label.Height()
+        End Function
+
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             If Caption IsNot Nothing Then Caption.Draw(e.Graphics, New Rectangle(0, 0, Width, Caption.Height()))

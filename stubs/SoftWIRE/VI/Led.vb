@@ -19,9 +19,7 @@ Namespace VI
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim area As Rectangle = Body()
-            Dim label As TextDisplay = If(lit, OnText, OffText)
-            Dim textHeight As Integer = 0
-            If label IsNot Nothing Then textHeight = label.Height()
+            Dim textHeight As Integer = DrawUnder(e.Graphics, If(lit, OnText, OffText))
             Dim size As Integer = Math.Min(area.Width, area.Height - textHeight) - 4
             If size > 0 Then
                 Dim lamp As New Rectangle((Width - size) \ 2, area.Y + 2, size, size)
@@ -30,7 +28,6 @@ Namespace VI
                 End Using
                 e.Graphics.DrawEllipse(Pens.DimGray, lamp)
             End If
-            If label IsNot Nothing Then label.Draw(e.Graphics, New Rectangle(0, area.Bottom - textHeight, Width, textHeight))
         End Sub
     End Class
 End Namespace

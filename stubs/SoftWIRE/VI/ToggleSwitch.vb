@@ -39,9 +39,7 @@ Namespace VI
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim area As Rectangle = Body()
-            Dim label As TextDisplay = If(state, OnText, OffText)
-            Dim textHeight As Integer = 0
-            If label IsNot Nothing Then textHeight = label.Height()
+            Dim textHeight As Integer = DrawUnder(e.Graphics, If(state, OnText, OffText))
             Dim slot As New Rectangle(Width \ 2 - 10, area.Y + 2, 20, area.Height - textHeight - 4)
             If slot.Height > 0 Then
                 e.Graphics.FillRectangle(Brushes.White, slot)
@@ -52,7 +50,6 @@ Namespace VI
                     e.Graphics.FillRectangle(brush, lever)
                 End Using
             End If
-            If label IsNot Nothing Then label.Draw(e.Graphics, New Rectangle(0, area.Bottom - textHeight, Width, textHeight))
         End Sub
     End Class
 End Namespace
