@@ -245,9 +245,9 @@ hata:
                         TextBox1.Text = (temp - sayıcı2) * Val(TextBox16.Text)
                     Else
                         ' The device counter wraps, so a raw value below the reference is counted
-                        ' across the wrap: reference 65000, raw 500 gives (500 + 65535 - 65000) =
-                        ' 1035, times the factor in TextBox16.
-                        TextBox1.Text = (temp + 65535 - sayıcı2) * Val(TextBox16.Text)
+                        ' across the wrap: reference 65000, raw 500 gives (500 + 65536 - 65000) =
+                        ' 1036, times the factor in TextBox16.
+                        TextBox1.Text = (temp + 65536 - sayıcı2) * Val(TextBox16.Text)
                     End If
                     ' The raw value is kept so Button2 can take it as the new reference.
                     sayıcı = temp

@@ -86,7 +86,8 @@ Public Class MonitoringTests
             w.Open()
             w.FlipSwitch()
             w.Wait(1200)
-            Assert.Equal(CStr((500 + 65535 - 65000) * 2), w.Box(1).Text)
+            ' 535 steps up to 65535, one to 0 and 500 more: 1036 counts, times the factor 2.
+            Assert.Equal("2072", w.Box(1).Text)
         End Using
     End Sub
 End Class
