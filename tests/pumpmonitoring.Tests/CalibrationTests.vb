@@ -1,21 +1,18 @@
 ' J1-J4: start, open, save and cancel calibration.
 Public Class CalibrationTests
-    ' 15 calibration values, the counter reference, the port number.
-    Private Const Settings As String = "200;0.05;0;0.04;100;0.1;0;0.6;0;1;0;0.5;0;0.25;2;100;7;"
-
     Private Shared Function Panel(ByVal w As Window) As Control
         Return w.Item(Of Control)("GroupBox14")
     End Function
 
     <Fact>
     Public Sub J1_StartReadsTheLastLineOfAyarIntoTheBoxes()
-        Using w As New Window("1;1;1;1;1;1;1;1;1;1;1;1;1;1;1;1;1;" & vbCrLf & Settings)
+        Using w As New Window("1;1;1;1;1;1;1;1;1;1;1;1;1;1;1;1;1;" & vbCrLf & Window.Settings)
             Assert.Equal("Bralario Kontrol Sistemleri", w.Form.Text)
             For number As Integer = 1 To 10
                 If number <= 7 Then Assert.IsType(Of SoftWIRE.VI.BarMeter)(w.Item(Of Control)("BarMeter" & number))
                 Assert.IsType(Of SoftWIRE.VI.Led)(w.Item(Of Control)("Led" & number))
             Next
-            Dim expected() As String = Settings.Split(";"c)
+            Dim expected() As String = Window.Settings.Split(";"c)
             For number As Integer = 2 To 16
                 Assert.Equal(expected(number - 2), w.Box(number).Text)
             Next
@@ -36,7 +33,7 @@ Public Class CalibrationTests
 
     <Fact>
     Public Sub J2_CalibrationOpensOnlyWhileTheSwitchIsOff()
-        Using w As New Window(Settings)
+        Using w As New Window(Window.Settings)
             w.Click("Button1")
             Assert.True(Panel(w).Visible)
             Assert.False(w.Item(Of Control)("ToggleSwitch2").Visible)
@@ -69,7 +66,7 @@ Public Class CalibrationTests
 
     <Fact>
     Public Sub J4_CancelDropsTheEditsAndClosesThePanel()
-        Using w As New Window(Settings)
+        Using w As New Window(Window.Settings)
             w.Click("Button1")
             w.Box(3).Text = "9"
             w.Box(17).Text = "4"

@@ -1,7 +1,5 @@
 ' J5-J6: live monitoring through the pump controller's stand-in, and the counter reset.
 Public Class MonitoringTests
-    ' Zero and gain of meters 1-7, the counter factor, the counter reference 100, port 7.
-    Private Const Settings As String = "200;0.05;0;0.04;100;0.1;0;0.6;0;1;0;0.5;0;0.25;2;100;7;"
     ' Raw channels 1-7, raw counter 600, lamps 1, 3 and 10 on.
     Private Const Frame As String = "1000 2000 300 100 1000 3000 4000 600 1010000001"
 
@@ -17,7 +15,7 @@ Public Class MonitoringTests
 
     <Fact>
     Public Sub J5_AFrameSetsMetersCounterAndLampsAndTheyAreDrawn()
-        Using w As New Window(Settings)
+        Using w As New Window(Window.Settings)
             w.StartController(7, Frame)
             w.FlipSwitch()
             w.Wait(1500)
@@ -43,7 +41,7 @@ Public Class MonitoringTests
 
     <Fact>
     Public Sub J5_NoDeviceABrokenFrameOrTheSwitchOffShowAllZeroAndOff()
-        Using w As New Window(Settings)
+        Using w As New Window(Window.Settings)
             Dim port = w.Item(Of AxMSCommLib.AxMSComm)("AxMSComm1")
             w.FlipSwitch()
             w.Wait(1200)
@@ -69,7 +67,7 @@ Public Class MonitoringTests
 
     <Fact>
     Public Sub J6_ResetCountsOnFromTheSavedReferenceAcrossTheWrap()
-        Using w As New Window(Settings)
+        Using w As New Window(Window.Settings)
             w.StartController(7, "0 0 0 0 0 0 0 65000 0000000000")
             w.FlipSwitch()
             w.Wait(1200)

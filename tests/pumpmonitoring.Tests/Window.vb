@@ -5,6 +5,10 @@
 Public Class Window
     Implements IDisposable
 
+    ' An ayar.txt line: zero and gain of meters 1-7, the counter factor, the counter reference 100,
+    ' port 7.
+    Public Const Settings As String = "200;0.05;0;0.04;100;0.1;0;0.6;0;1;0;0.5;0;0.25;2;100;7;"
+
     Public ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Public Form As pump_monitoring.form1
     Private ReadOnly home As String = Environment.CurrentDirectory
