@@ -40,7 +40,7 @@ Partial Public Class form1
     Friend WithEvents TextBox17 As System.Windows.Forms.TextBox
 
     Private sayıcı As Integer '(anlık değer)
-    Private sayıcı2 As Integer '(sayıcı 0ğerine getirmek için)
+    Private sayıcı2 As Integer '(sayıcıyı 0 değerine getirmek için)
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         If ToggleSwitch2.OutputValue = True Then
             MsgBox("HABERLEŞME AÇIKKEN KALİBRASYON YAPAMAZSINIZ!")
@@ -96,7 +96,7 @@ Partial Public Class form1
     End Sub
     Private Sub kayıt_getir()
         Dim yol As String = "ayar.txt"
-        Dim dosya_sayısı, acı, satır As Integer
+        Dim konum, son_ayırıcı, alan_no As Integer
         Dim karakter, deger As String
         On Error GoTo hata
 
@@ -110,85 +110,85 @@ Partial Public Class form1
         End If
         ' When the file is missing, deger is Nothing and this line raises an error, which lands in
         ' hata and opens the calibration panel.
-        For dosya_sayısı = 1 To deger.Length
-            karakter = Mid(deger, dosya_sayısı, 1)
+        For konum = 1 To deger.Length
+            karakter = Mid(deger, konum, 1)
             If karakter = ";" Then
-                satır = satır + 1
+                alan_no = alan_no + 1
             End If
             ' Field n is the text between semicolon n-1 and semicolon n, so the order here must
             ' match the order kayıt writes.
-            If karakter = ";" And satır = 1 Then
-                TextBox2.Text = Mid(deger, 1, dosya_sayısı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 1 Then
+                TextBox2.Text = Mid(deger, 1, konum - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 2 Then
-                TextBox3.Text = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 2 Then
+                TextBox3.Text = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 3 Then
-                TextBox4.Text = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 3 Then
+                TextBox4.Text = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 4 Then
-                TextBox5.Text = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 4 Then
+                TextBox5.Text = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 5 Then
-                TextBox6.Text = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 5 Then
+                TextBox6.Text = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 6 Then
-                TextBox7.Text = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 6 Then
+                TextBox7.Text = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 7 Then
-                TextBox8.Text = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 7 Then
+                TextBox8.Text = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 8 Then
-                TextBox9.Text = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 8 Then
+                TextBox9.Text = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 9 Then
-                TextBox10.Text = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 9 Then
+                TextBox10.Text = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 10 Then
-                TextBox11.Text = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 10 Then
+                TextBox11.Text = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 11 Then
-                TextBox12.Text = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 11 Then
+                TextBox12.Text = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 12 Then
-                TextBox13.Text = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 12 Then
+                TextBox13.Text = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 13 Then
-                TextBox14.Text = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 13 Then
+                TextBox14.Text = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 14 Then
-                TextBox15.Text = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 14 Then
+                TextBox15.Text = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 15 Then
-                TextBox16.Text = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 15 Then
+                TextBox16.Text = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 16 Then
+            If karakter = ";" And alan_no = 16 Then
                 ' The counter reference is restored here so a reset survives a restart.
-                sayıcı2 = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+                sayıcı2 = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 17 Then
-                TextBox17.Text = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 17 Then
+                TextBox17.Text = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
-            If karakter = ";" And satır = 18 Then
-                sayıcı2 = Mid(deger, acı + 1, dosya_sayısı - acı - 1)
-                acı = dosya_sayısı
+            If karakter = ";" And alan_no = 18 Then
+                sayıcı2 = Mid(deger, son_ayırıcı + 1, konum - son_ayırıcı - 1)
+                son_ayırıcı = konum
             End If
         Next
         Exit Sub
