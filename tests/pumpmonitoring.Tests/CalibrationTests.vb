@@ -1,11 +1,11 @@
-' J1-J4: start, open, save and cancel calibration.
+' Start, open, save and cancel calibration.
 Public Class CalibrationTests
     Private Shared Function Panel(ByVal w As Window) As Control
         Return w.Item(Of Control)("GroupBox14")
     End Function
 
     <Fact>
-    Public Sub J1_StartReadsTheLastLineOfAyarIntoTheBoxes()
+    Public Sub StartReadsTheLastLineOfAyarIntoTheBoxes()
         Using w As New Window("1;1;1;1;1;1;1;1;1;1;1;1;1;1;1;1;1;" & vbCrLf & Window.Settings)
             Assert.Equal("Bralario Kontrol Sistemleri", w.Form.Text)
             For number As Integer = 1 To 10
@@ -22,7 +22,7 @@ Public Class CalibrationTests
     End Sub
 
     <Fact>
-    Public Sub J1_WithoutAReadableAyarThePanelOpensAtOnce()
+    Public Sub WithoutAReadableAyarThePanelOpensAtOnce()
         Using w As New Window()
             Assert.True(Panel(w).Visible)
         End Using
@@ -32,7 +32,7 @@ Public Class CalibrationTests
     End Sub
 
     <Fact>
-    Public Sub J2_CalibrationOpensOnlyWhileTheSwitchIsOff()
+    Public Sub CalibrationOpensOnlyWhileTheSwitchIsOff()
         Using w As New Window(Window.Settings)
             w.Click("Button1")
             Assert.True(Panel(w).Visible)
@@ -45,7 +45,7 @@ Public Class CalibrationTests
     End Sub
 
     <Fact>
-    Public Sub J3_SaveWritesOneLineOf17FieldsOnlyWhenEveryBoxIsNumeric()
+    Public Sub SaveWritesOneLineOf17FieldsOnlyWhenEveryBoxIsNumeric()
         Using w As New Window()
             For number As Integer = 2 To 16
                 w.Box(number).Text = CStr(number)
@@ -65,7 +65,7 @@ Public Class CalibrationTests
     End Sub
 
     <Fact>
-    Public Sub J4_CancelDropsTheEditsAndClosesThePanel()
+    Public Sub CancelDropsTheEditsAndClosesThePanel()
         Using w As New Window(Window.Settings)
             w.Click("Button1")
             w.Box(3).Text = "9"

@@ -1,4 +1,4 @@
-' J5-J6: live monitoring through the pump controller's stand-in, and the counter reset.
+' Live monitoring through the pump controller's stand-in, and the counter reset.
 Public Class MonitoringTests
     ' Raw channels 1-7, raw counter 600, lamps 1, 3 and 10 on.
     Private Const Frame As String = "1000 2000 300 100 1000 3000 4000 600 1010000001"
@@ -14,7 +14,7 @@ Public Class MonitoringTests
     End Sub
 
     <Fact>
-    Public Sub J5_AFrameSetsMetersCounterAndLampsAndTheyAreDrawn()
+    Public Sub AFrameSetsMetersCounterAndLampsAndTheyAreDrawn()
         Using w As New Window(Window.Settings)
             w.StartController(7, Frame)
             w.FlipSwitch()
@@ -40,7 +40,7 @@ Public Class MonitoringTests
     End Sub
 
     <Fact>
-    Public Sub J5_NoDeviceABrokenFrameOrTheSwitchOffShowAllZeroAndOff()
+    Public Sub NoDeviceABrokenFrameOrTheSwitchOffShowAllZeroAndOff()
         Using w As New Window(Window.Settings)
             Dim port = w.Item(Of AxMSCommLib.AxMSComm)("AxMSComm1")
             w.FlipSwitch()
@@ -66,7 +66,7 @@ Public Class MonitoringTests
     End Sub
 
     <Fact>
-    Public Sub J6_ResetCountsOnFromTheSavedReferenceAcrossTheWrap()
+    Public Sub ResetCountsOnFromTheSavedReferenceAcrossTheWrap()
         Using w As New Window(Window.Settings)
             w.StartController(7, "0 0 0 0 0 0 0 65000 0000000000")
             w.FlipSwitch()
